@@ -1,0 +1,142 @@
+Imports System.Data.OleDb
+''' <summary>
+''' Edits the single company profile, always the CompanyInfo row with ID 1.
+''' </summary>
+Public Class frmCompanyInformation
+    Private Sub frmCompanyInformation_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        ' Enter (key code 13) moves focus to the next control. KeyPreview lets the form see keys
+        ' before the text boxes do.
+        If e.KeyCode = 13 Then
+            SendKeys.Send("{TAB}")
+        End If
+    End Sub
+
+    Private Sub frmCompanyInformation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim dt1 As DataTable
+        Try
+            dt1 = GetDataFromTable("SELECT * FROM CompanyInfo WHERE ID = 1")
+        Catch ex As Exception
+            ' If the read fails, the fields stay empty and no message is shown.
+            Exit Sub
+        End Try
+        If dt1.Rows.Count > 0 Then
+            txtArName.Text = dt1.Rows(0)("ArCompanyName").ToString
+            txtEnName.Text = dt1.Rows(0)("EnCompanyName").ToString
+            txtArAddress.Text = dt1.Rows(0)("ArCompanyAddress").ToString
+            txtEnAddress.Text = dt1.Rows(0)("EnCompanyAddress").ToString
+            txtPhone.Text = dt1.Rows(0)("Phone").ToString
+            txtFax.Text = dt1.Rows(0)("Fax").ToString
+            txtPostBox.Text = dt1.Rows(0)("PostBox").ToString
+            txtEmail.Text = dt1.Rows(0)("Email").ToString
+            txtWebSite.Text = dt1.Rows(0)("WebSite").ToString
+            ' A NULL Logo column gives an empty string from ToString, so a missing logo clears the
+            ' picture.
+            If dt1.Rows(0)("Logo").ToString <> "" Then
+                pbLogo.BackgroundImage = BytesToImage(dt1.Rows(0)("Logo"))
+            Else
+                pbLogo.BackgroundImage = Nothing
+            End If
+        End If
+    End Sub
+
+    Private Sub btnUploade_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUploade.Click
+        Dim dlg As New OpenFileDialog
+        dlg.Filter = "Image Files (*.bmp, *.jpg, *.png,*.jpeg)|*.bmp;*.jpg;*.png;*.jpeg"
+        dlg.Title = "Load Image"
+        If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            pbLogo.BackgroundImage = Image.FromFile(dlg.FileName)
+        End If
+    End Sub
+
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        pbLogo.BackgroundImage = Nothing
+    End Sub
+
+
+    ''' <summary>
+    ''' Only updates row ID 1 and never inserts it, so that row must already exist.
+    ''' </summary>
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        Dim bytImage1() As Byte
+        If IsNothing(pbLogo.BackgroundImage) = False Then
+            bytImage1 = ImageToBytes(pbLogo.BackgroundImage)
+        Else
+            bytImage1 = Nothing
+        End If
+        Dim result As Integer = 0
+        Try
+            ' Doubling single quotes keeps an apostrophe inside the SQL text literal, e.g. O'Neil
+            ' becomes 'O''Neil'.
+            result = DoCommand("UPDATE CompanyInfo SET ArCompanyName = '" + txtArName.Text.Replace("'", "''") + "', EnCompanyName ='" + txtEnName.Text().Replace("'", "''") + _
+                                "', ArCompanyAddress ='" + txtArAddress.Text().Replace("'", "''") + "', EnCompanyAddress= '" + txtEnAddress.Text().Replace("'", "''") + _
+                                "',Phone= '" + txtPhone.Text().Replace("'", "''") + "', Fax = '" + txtFax.Text().Replace("'", "''") + "' , PostBox= '" + txtPostBox.Text().Replace("'", "''") + "' , Email= '" + txtEmail.Text().Replace("'", "''") + _
+                                "' , WebSite= '" + txtWebSite.Text().Replace("'", "''") + "',Logo = @strImage1 WHERE ID = 1", bytImage1, True)
+        Catch ex As Exception
+            result = 0
+        End Try
+        ' Success means exactly one row was changed. If no row with ID 1 exists the update changes
+        ' 0 rows, and an exception also leaves 0, so the message shows 0.
+        If result <> 1 Then
+            MessageBox.Show("لم يتم حفظ معلومات الشركة   ,  " & result)
+        End If
+    End Sub
+
+    Public Function ImageToBytes(ByVal MyImage As Image) As Byte()
+        Try
+            If Not MyImage Is Nothing Then
+                ' Draws the image onto a new bitmap of the same size so it is always stored as
+                ' PNG, whatever the source format.
+                Dim MyBitMap As New Bitmap(MyImage, MyImage.Width, MyImage.Height)
+                Dim MyStream As New System.IO.MemoryStream
+                MyBitMap.Save(MyStream, System.Drawing.Imaging.ImageFormat.Png)
+                Dim bytA() As Byte
+                bytA = MyStream.GetBuffer
+                MyStream.Close()
+                Return bytA
+            Else
+                Return Nothing
+            End If
+        Catch ex As Exception
+            ' Any failure returns Nothing, the same as having no image.
+            Return Nothing
+        End Try
+    End Function
+
+    Public Function BytesToImage(ByVal FldName As Byte()) As Image
+        Try
+            If FldName IsNot DBNull.Value Then
+                Dim bytBLOBData() As Byte
+                bytBLOBData = FldName
+                Dim MyStream As New System.IO.MemoryStream(bytBLOBData)
+                Dim MyImage As Image
+                MyImage = Image.FromStream(MyStream)
+                MyStream.Close()
+                Return MyImage
+            Else
+                Return Nothing
+            End If
+        Catch ex As Exception
+            Return Nothing
+        End Try
+
+    End Function
+
+
+
+    Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
+        Dim dtInfo As DataTable
+        Try
+
+            ' The report reads the row stored in the database, not the form fields, so edits that
+            ' haven't been saved do not print.
+            dtInfo = GetDataFromTable("SELECT * FROM CompanyInfo WHERE ID = 1")
+        Catch ex As Exception
+            Exit Sub
+        End Try
+
+        Dim rptForm As New ReportViewForm()
+        rptForm.Parameter("CompanyInfo") = dtInfo
+        rptForm.ShowDialog()
+
+    End Sub
+End Class
