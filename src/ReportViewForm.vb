@@ -70,7 +70,7 @@ Public Class ReportViewForm
     ''' ID is stored only when the options panel is shown. Otherwise it stays 0, and Refresh would
     ''' look up Cheque ID 0.
     ''' </summary>
-    Public Sub New(ByVal ShowReportOption As Boolean, ByVal ID As Integer)
+    Public Sub New(Optional ByVal ShowReportOption As Boolean = False, Optional ByVal ID As Integer = 0)
         InitializeComponent()
 
         Me.pnlReportOptions.Visible = ShowReportOption

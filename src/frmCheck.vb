@@ -240,20 +240,14 @@ Public Class frmCheck
             End If
             Dim Frm As New ReportViewForm(True, ID)
 
-            Frm.rpt = DT
-            Frm.FormulaName = "CheckReport"
-            Frm.FormulaValue = StrTxt
-            Frm.FormulaFileName = ""
+            Frm.PrintPreview("CheckReport", StrTxt) = DT
             Frm.ShowDialog()
         Else
             If DT.Rows.Count > 0 Then
                 StrTxt = (New clsConversion).ConvertNumberToENG(txtValue.Text)
             End If
             Dim Frm As New ReportViewForm(True, ID)
-            Frm.rpt = DT
-            Frm.FormulaName = "EnCheckReport"
-            Frm.FormulaValue = StrTxt
-            Frm.FormulaFileName = ""
+            Frm.PrintPreview("EnCheckReport", StrTxt) = DT
             Frm.ShowDialog()
         End If
 
@@ -728,12 +722,12 @@ Public Class frmCheck
     End Sub
 
     Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Form2.ShowDialog()
+        frmCompanyInformation.ShowDialog()
 
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Freg.ShowDialog()
+        frmSettings.ShowDialog()
     End Sub
 
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click

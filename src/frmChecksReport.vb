@@ -63,7 +63,7 @@ Public Class frmChecksReport
         End Try
 
         Dim PrintReportForm As New ReportViewForm
-        PrintReportForm.DataSource("AllCheckReport", "", "") = SqlCc
+        PrintReportForm.PrintPreview("AllCheckReport", "", "") = SqlCc
         PrintReportForm.ShowDialog()
 
     End Sub

@@ -135,7 +135,7 @@ Public Class frmCompanyInformation
         End Try
 
         Dim rptForm As New ReportViewForm()
-        rptForm.Parameter("CompanyInfo") = dtInfo
+        rptForm.PrintPreview("CompanyInfo") = dtInfo
         rptForm.ShowDialog()
 
     End Sub

@@ -152,8 +152,8 @@ Public Class frmCustomers
         Dim r As New ReportViewForm
         ' ReportSource must be assigned before the next line, which calls SetDataSource through
         ' it.
-        r.CrystalReportViewer1.ReportSource = New CustomerInfo
-        r.CrystalReportViewer1.ReportSource.SetDataSource(result)
+        r.CrystalReportViewer.ReportSource = New CustomerInfo
+        r.CrystalReportViewer.ReportSource.SetDataSource(result)
         r.ShowDialog()
 
     End Sub

@@ -17,7 +17,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.CheckPrint.frmStarter
+            Me.MainForm = Global.CheckPrint.frmCheck
         End Sub
     End Class
 End Namespace
