@@ -1,0 +1,41 @@
+Public Class frmSearch
+
+    Public ID As Integer
+
+    Private Sub frmSearch_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        FillGrid()
+    End Sub
+
+    Private Sub FillGrid()
+        Dim dt As DataTable
+
+        Try
+            ' An empty box matches every cheque.
+            dt = GetDataFromTable("SELECT ID,CheckNo,CheckDate,Customer,CheckAmmount FROM Cheque WHERE CheckNo LIKE ? ORDER BY ID", "%" & txtCheckNo.Text.Trim & "%")
+
+            If dt Is Nothing Then
+                Throw New Exception("")
+            End If
+        Catch ex As Exception
+            Exit Sub
+        End Try
+
+        DataGridView1.DataSource = dt
+
+    End Sub
+
+    Private Sub txtCheckNo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCheckNo.KeyDown
+
+        If e.KeyCode = Keys.Enter Then
+            FillGrid()
+        End If
+
+    End Sub
+
+    Private Sub DataGridView1_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
+
+        ID = CInt(DataGridView1("colID", e.RowIndex).Value.ToString)
+        Me.DialogResult = Windows.Forms.DialogResult.OK
+    End Sub
+End Class
