@@ -6,7 +6,7 @@ Namespace Windows.Forms
     Public Class CrystalReportViewer
         Inherits Global.System.Windows.Forms.UserControl
 
-        Private ReadOnly view As New Global.System.Windows.Forms.TextBox With {.Multiline = True, .ReadOnly = True, .ScrollBars = Global.System.Windows.Forms.ScrollBars.Both, .WordWrap = False, .Dock = Global.System.Windows.Forms.DockStyle.Fill}
+        Private ReadOnly view As New Global.System.Windows.Forms.TextBox With {.Multiline = True, .ReadOnly = True, .ScrollBars = Global.System.Windows.Forms.ScrollBars.Both, .WordWrap = False, .TabStop = False, .RightToLeft = Global.System.Windows.Forms.RightToLeft.No, .Dock = Global.System.Windows.Forms.DockStyle.Fill}
         Private source As Object
 
         Public Sub New()
