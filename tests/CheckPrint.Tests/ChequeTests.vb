@@ -1,17 +1,9 @@
 Public Class ChequeTests
     Inherits FreshDatabase
 
-    Private Function NewCheque(ByVal no As String, ByVal name As String, ByVal value As String) As frmCheck
-        Dim main As frmCheck = MainWindowTests.OpenMain()
-        main.txtChequeNo.Text = no
-        main.txtCustomerName.Text = name
-        main.txtValue.Text = value
-        Return main
-    End Function
-
     <Fact>
     Public Sub SaveInsertsThenUpdatesTheLoadedCheque()
-        Dim main As frmCheck = NewCheque("1001", "أحمد علي", "150.750")
+        Dim main As frmCheck = MainWindowTests.OpenMain("1001", "أحمد علي", "150.750")
         main.btnSave.PerformClick()
         Assert.Equal("", main.txtChequeNo.Text)
         Modals.Run(Sub() main.btnSearch.PerformClick(), Modals.Pick("1001"))
@@ -25,7 +17,7 @@ Public Class ChequeTests
 
     <Fact>
     Public Sub SaveRefusesAnEmptyNumberNameOrValue()
-        Dim main As frmCheck = NewCheque("", "أحمد", "5")
+        Dim main As frmCheck = MainWindowTests.OpenMain("", "أحمد", "5")
         Dim m As New Modals(Modals.Press(DialogResult.OK), Modals.Press(DialogResult.OK), Modals.Press(DialogResult.OK))
         Using m
             main.btnSave.PerformClick()
@@ -53,7 +45,7 @@ Public Class ChequeTests
 
     <Fact>
     Public Sub DeleteRemovesTheLoadedChequeThenAsksThePassword()
-        Dim main As frmCheck = NewCheque("55", "سامي", "10")
+        Dim main As frmCheck = MainWindowTests.OpenMain("55", "سامي", "10")
         main.btnSave.PerformClick()
         Modals.Run(Sub() main.btnSearch.PerformClick(), Modals.Pick("55"))
         Modals.Run(Sub() main.btnDelete.PerformClick(), Modals.Press(DialogResult.Yes), Modals.Type("00123"))
@@ -63,7 +55,7 @@ Public Class ChequeTests
 
     <Fact>
     Public Sub NewClearsTheScreenSoTheNextSaveAddsACheque()
-        Dim main As frmCheck = NewCheque("1", "سامي", "10")
+        Dim main As frmCheck = MainWindowTests.OpenMain("1", "سامي", "10")
         main.btnSave.PerformClick()
         Modals.Run(Sub() main.btnSearch.PerformClick(), Modals.Pick("1"))
         main.Button2.PerformClick()
@@ -92,7 +84,7 @@ Public Class ChequeTests
 
     <Fact>
     Public Sub TrialEndRefusesSaveAndThenPrint()
-        Dim main As frmCheck = NewCheque("9", "سامي", "10")
+        Dim main As frmCheck = MainWindowTests.OpenMain("9", "سامي", "10")
         Global.CheckPrint.My.Settings.NOP = Global.CheckPrint.My.Settings.COP
         Try
             Dim m As New Modals(Modals.Press(DialogResult.OK), Modals.Press(DialogResult.OK))

@@ -10,6 +10,14 @@ Public Class MainWindowTests
         Return main
     End Function
 
+    Friend Shared Function OpenMain(ByVal no As String, ByVal name As String, ByVal value As String) As frmCheck
+        Dim main As frmCheck = OpenMain()
+        main.txtChequeNo.Text = no
+        main.txtCustomerName.Text = name
+        main.txtValue.Text = value
+        Return main
+    End Function
+
     <Fact>
     Public Sub StartLoadsBanksTitlesAndDriveId()
         DoCommand("INSERT INTO Banks (BankName) VALUES (?)", Nothing, False, "البنك العربي")

@@ -3,19 +3,11 @@ Imports System.IO
 Public Class ReportTests
     Inherits FreshDatabase
 
-    Private Shared Function FilledMain(ByVal no As String, ByVal name As String, ByVal value As String) As frmCheck
-        Dim main As frmCheck = MainWindowTests.OpenMain()
-        main.txtChequeNo.Text = no
-        main.txtCustomerName.Text = name
-        main.txtValue.Text = value
-        Return main
-    End Function
-
     <Fact>
     Public Sub PrintSavesAndPreviewsTheChequeThenAsksForAVoucher()
         DoCommand("UPDATE Settings SET PrintFromCheck = 1 WHERE ID = 1", Nothing, False)
         DoCommand("UPDATE ReportOption SET fldLeft = 5000, fldTop = 700 WHERE ID = 3", Nothing, False)
-        Dim main As frmCheck = FilledMain("12", "أحمد علي", "150.750")
+        Dim main As frmCheck = MainWindowTests.OpenMain("12", "أحمد علي", "150.750")
         Dim preview As String = ""
         Dim m As New Modals(Modals.Look(Sub(f) preview = Modals.Report(f)), Modals.Press(DialogResult.No))
         Using m
@@ -33,7 +25,7 @@ Public Class ReportTests
     Public Sub EnglishModeShowsEnglishTextsMessagesAndCheque()
         Global.CheckPrint.My.Settings.SysLang = "en"
         DoCommand("UPDATE ReportOption SET EnfldLeft = 300 WHERE ID = 6", Nothing, False)
-        Dim main As frmCheck = FilledMain("", "John", "1250.5")
+        Dim main As frmCheck = MainWindowTests.OpenMain("", "John", "1250.5")
         Dim preview As String = ""
         Dim m As New Modals(Modals.Press(DialogResult.OK), Modals.Look(Sub(f) preview = Modals.Report(f)))
         Using m
@@ -49,7 +41,7 @@ Public Class ReportTests
 
     <Fact>
     Public Sub PositionsArePickedSavedMovedResetAndStandardised()
-        Dim main As frmCheck = FilledMain("3", "سامي", "10")
+        Dim main As frmCheck = MainWindowTests.OpenMain("3", "سامي", "10")
         Dim shown As New List(Of String)
         Dim m As New Modals(Sub(f)
                                 Dim viewer As ReportViewForm = CType(f, ReportViewForm)
@@ -151,7 +143,7 @@ Public Class ReportTests
     Public Sub VoucherFromAChequeIsNumberedAndPreviewed()
         DoCommand("UPDATE Settings SET PayedNoStart = 7 WHERE ID = 1", Nothing, False)
         DoCommand("INSERT INTO PaymentVoucher (PayedNo) VALUES (9)", Nothing, False)
-        Dim main As frmCheck = FilledMain("31", "سامي", "20.500")
+        Dim main As frmCheck = MainWindowTests.OpenMain("31", "سامي", "20.500")
         main.txtDescription.Text = "دفعة"
         Dim state As String = "", preview As String = ""
         Modals.Run(Sub() main.btnPrint.PerformClick(), Modals.Press(DialogResult.Cancel))
