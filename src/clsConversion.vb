@@ -13,7 +13,8 @@ Public Class clsConversion
             n \= 1000
             i += 1
         Loop
-        Return If(s = "", "صفر", s) & " دينار" & If(fils > 0, " و " & ArbGroup(fils) & " فلس", "")
+        Dim r As Long = CLng(Int(d)) Mod 100
+        Return If(s = "", "صفر", s) & If(r >= 3 And r <= 10, " دنانير", " دينار") & If(fils > 0, " و " & ArbGroup(fils) & If(fils Mod 100 >= 3 And fils Mod 100 <= 10, " فلوس", " فلس"), "")
     End Function
 
     ' Amount in English words, in dinars and fils.
@@ -26,7 +27,7 @@ Public Class clsConversion
             n \= 1000
             i += 1
         Loop
-        Return If(s = "", "Zero", s.Trim) & " Dinars" & If(fils > 0, " and " & EngGroup(fils) & " Fils", "")
+        Return If(s = "", "Zero", s.Trim) & If(Int(d) = 1, " Dinar", " Dinars") & If(fils > 0, " and " & EngGroup(fils) & " Fils", "")
     End Function
 
     Private Function EngGroup(ByVal n As Integer) As String
