@@ -1,8 +1,9 @@
 ' Stands in for the Crystal Reports engine (a renderer and printer that can't be had here).
 ' A report file is plain text, one report object a line:
 '   section kind name left top shows
-' kind is field or text; a field shows a column of the data source or, written @Name, a formula
-' field; a text object shows the rest of the line. Left and Top are twips.
+' kind is field or text; a field shows a column of the data source, written @Name a formula
+' field, written 'text' that text; a text object shows the rest of the line. Shows written
+' ?Column first prints the object only in rows where that Boolean column is true. Left and Top are twips.
 Imports System.Collections.Generic
 Imports System.Data
 Imports System.IO
@@ -32,6 +33,10 @@ Namespace CrystalReports.Engine
                     item.Left = CInt(parts(3))
                     item.Top = CInt(parts(4))
                     item.Shows = If(parts.Length > 5, parts(5), "")
+                    If item.Shows.StartsWith("?") Then
+                        item.ShowsWhen = item.Shows.Substring(1, item.Shows.IndexOf(" "c) - 1)
+                        item.Shows = item.Shows.Substring(item.Shows.IndexOf(" "c) + 1)
+                    End If
                     Dim number As Integer = CInt(parts(0))
                     If Not ReportDefinition.Sections.ContainsKey(number) Then ReportDefinition.Sections.Add(number, New Section)
                     ReportDefinition.Sections(number).ReportObjects.Add(item.Name, item)
@@ -60,6 +65,7 @@ Namespace CrystalReports.Engine
                 Dim rows As Integer = If(number = 2, rowCount, 1)
                 For row As Integer = 0 To rows - 1
                     For Each item As ReportObject In ReportDefinition.Sections(number).ReportObjects.Values
+                        If item.ShowsWhen <> "" AndAlso (row >= rowCount OrElse Not CBool(data.Rows(row)(item.ShowsWhen))) Then Continue For
                         text.AppendLine(String.Format("{0} ({1}, {2}): {3}", item.Name, item.Left, item.Top, ValueOf(item, row)))
                     Next
                 Next
@@ -69,6 +75,7 @@ Namespace CrystalReports.Engine
 
         Private Function ValueOf(ByVal item As ReportObject, ByVal row As Integer) As String
             If TypeOf item Is TextObject Then Return item.Shows
+            If item.Shows.StartsWith("'") Then Return item.Shows.Trim("'"c)
             If item.Shows.StartsWith("@") Then Return DataDefinition.FormulaFields(item.Shows.Substring(1)).Text.Trim("'"c)
             If row >= If(data Is Nothing, 0, data.Rows.Count) OrElse Not data.Columns.Contains(item.Shows) Then Return ""
             Return data.Rows(row)(item.Shows).ToString()
@@ -97,6 +104,7 @@ Namespace CrystalReports.Engine
         Public Property Left As Integer
         Public Property Top As Integer
         Friend Property Shows As String
+        Friend Property ShowsWhen As String = ""
     End Class
 
     Public Class FieldObject

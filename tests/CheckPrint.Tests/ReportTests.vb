@@ -8,6 +8,9 @@ Public Class ReportTests
         DoCommand("UPDATE Settings SET PrintFromCheck = 1 WHERE ID = 1", Nothing, False)
         DoCommand("UPDATE ReportOption SET fldLeft = 5000, fldTop = 700 WHERE ID = 3", Nothing, False)
         Dim main As frmCheck = MainWindowTests.OpenMain("12", "أحمد علي", "150.750")
+        main.chkIsDate.Checked = True
+        main.chkIsCO.Checked = True
+        main.chkIsFirst.Checked = True
         Dim preview As String = ""
         Dim m As New Modals(Modals.Look(Sub(f) preview = Modals.Report(f)), Modals.Press(DialogResult.No))
         Using m
@@ -18,6 +21,9 @@ Public Class ReportTests
         Assert.Contains("DecimalAmmount1 (8600, 1300): 150.75", preview)
         Assert.Contains("NumbertText1 (1800, 1900): مائة وخمسون دينار و سبعمائة وخمسون فلس", preview)
         Assert.Contains("IntText1 (9800, 1900): فقط", preview)
+        Assert.Contains("CheckDate2 (8600, 400): ", preview)
+        Assert.Contains("UnderLine2 (400, 300): //      //", preview)
+        Assert.Contains("FirstBeneficiary1 (400, 550): للمستفيد الأول فقط", preview)
         Assert.Equal({"هل تريد طباعة سند صرف"}, m.Messages.ToArray())
     End Sub
 
@@ -37,6 +43,9 @@ Public Class ReportTests
         Assert.Equal({"Please enter the check number"}, m.Messages.ToArray())
         Assert.Contains("NumbertText1 (300, 1900): One Thousand Two Hundred Fifty Dinars and Five Hundred Fils", preview)
         Assert.Contains("IntText1 (600, 1900): Only", preview)
+        Assert.DoesNotContain("CheckDate2", preview)
+        Assert.DoesNotContain("UnderLine2", preview)
+        Assert.DoesNotContain("A/C Payee Only", preview)
     End Sub
 
     <Fact>
@@ -178,6 +187,6 @@ Public Class ReportTests
             Console.SetOut(before)
         End Try
         Assert.Equal("خالد", Scalar("SELECT CustName FROM PaymentVoucher WHERE PayedNo = 44"))
-        Assert.Contains("TafqeetText1 (2000, 1600): ثلاثة دينار", output.ToString())
+        Assert.Contains("TafqeetText1 (2000, 1600): ثلاثة دنانير", output.ToString())
     End Sub
 End Class
