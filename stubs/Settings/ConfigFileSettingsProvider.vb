@@ -1,6 +1,6 @@
 ' Stands in for the framework's settings provider, which under Mono ignores the user-scoped values
 ' of the program's .config file and saves user.config without them. Values come from the .config
-' file, then from user.config in the user's local application data, where they are saved.
+' file, then from user.config in the user's local application data, where the changed ones are saved.
 Imports System.Collections.Generic
 Imports System.Configuration
 Imports System.IO
@@ -43,11 +43,14 @@ Public Class ConfigFileSettingsProvider
     End Function
 
     Public Overrides Sub SetPropertyValues(ByVal context As SettingsContext, ByVal collection As SettingsPropertyValueCollection)
-        Dim group As New XElement(CStr(context("GroupName")))
+        Dim stored As New Dictionary(Of String, String)
+        Read(UserFile, CStr(context("GroupName")), stored)
         For Each value As SettingsPropertyValue In collection
-            If value.Property.Attributes.Contains(GetType(UserScopedSettingAttribute)) Then
-                group.Add(New XElement("setting", New XAttribute("name", value.Name), New XAttribute("serializeAs", "String"), New XElement("value", value.SerializedValue)))
-            End If
+            If value.IsDirty AndAlso value.Property.Attributes.Contains(GetType(UserScopedSettingAttribute)) Then stored(value.Name) = CStr(value.SerializedValue)
+        Next
+        Dim group As New XElement(CStr(context("GroupName")))
+        For Each setting As KeyValuePair(Of String, String) In stored
+            group.Add(New XElement("setting", New XAttribute("name", setting.Key), New XAttribute("serializeAs", "String"), New XElement("value", setting.Value)))
         Next
         Directory.CreateDirectory(Path.GetDirectoryName(UserFile))
         Call New XDocument(New XElement("configuration", New XElement("userSettings", group))).Save(UserFile)
