@@ -13,8 +13,7 @@ Public Class clsConversion
             n \= 1000
             i += 1
         Loop
-        Dim r As Long = CLng(Int(d)) Mod 100
-        Return If(s = "", "صفر", s) & If(r >= 3 And r <= 10, " دنانير", " دينار") & If(fils > 0, " و " & ArbGroup(fils) & If(fils Mod 100 >= 3 And fils Mod 100 <= 10, " فلوس", " فلس"), "")
+        Return If(s = "", "صفر", s) & " " & ArbCounted(CLng(Int(d)), "دينار", "دنانير") & If(fils > 0, " و " & ArbGroup(fils) & " " & ArbCounted(fils, "فلس", "فلوس"), "")
     End Function
 
     ' Amount in English words, in dinars and fils.
@@ -43,13 +42,18 @@ Public Class clsConversion
         Return (s & O(n)).Trim
     End Function
 
+    ' The noun after an Arabic count: plural when the count's last two digits are 3 to 10.
+    Private Function ArbCounted(ByVal n As Long, ByVal one As String, ByVal many As String) As String
+        Return If(n Mod 100 >= 3 And n Mod 100 <= 10, many, one)
+    End Function
+
     Private Function ArbGroup(ByVal n As Integer, Optional ByVal one As String = "", Optional ByVal two As String = "", Optional ByVal many As String = "") As String
         Dim r As Integer = n Mod 100
         If one <> "" Then
             If n = 1 Then Return one
             If n = 2 Then Return two
             If n > 100 And r < 3 And r > 0 Then Return ArbGroup(n - r, one, two, many) & " و" & ArbGroup(r, one, two, many)
-            Return If(n = 200, "مائتا", ArbGroup(n)) & " " & If(r >= 3 And r <= 10, many, one)
+            Return If(n = 200, "مائتا", ArbGroup(n)) & " " & ArbCounted(n, one, many)
         End If
         Dim O() As String = Split(",واحد,اثنان,ثلاثة,أربعة,خمسة,ستة,سبعة,ثمانية,تسعة,عشرة,أحد عشر,اثنا عشر,ثلاثة عشر,أربعة عشر,خمسة عشر,ستة عشر,سبعة عشر,ثمانية عشر,تسعة عشر", ",")
         Dim T() As String = Split(",,عشرون,ثلاثون,أربعون,خمسون,ستون,سبعون,ثمانون,تسعون", ",")
