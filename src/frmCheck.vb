@@ -573,9 +573,22 @@ Public Class frmCheck
                 End If
             End If
 
+            Dim strPass As String
+            Dim n As Integer = 1
+
+            Do Until n = 5 Or strPass = "00123"
+                strPass = InputBox("ادخل كلمة المرور ", "كلمة مرور مطلوبة")
+                n = n + 1
+            Loop
+
+            If n = 5 And strPass <> "00123" Then
+                MsgBox("كلمة المرور التي ادخلتها خاطئة... الرجاء حاول مرة أخرى", MsgBoxStyle.OkOnly, "خطأ في كلمة المرور")
+                End
+                Me.Show()
+            End If
 
             Dim RowsEffectedCount As Integer = 0
-            RowsEffectedCount = DoCommand("DELETE FROM Cheque WHERE CheckNo ='" & txtChequeNo.Text.Replace("'", "''") & "'", Nothing, False)
+            RowsEffectedCount = DoCommand("DELETE FROM Cheque WHERE ID = ?", Nothing, False, ID)
             If RowsEffectedCount = 1 Then
                 ID = 0
                 chkIsCO.Checked = False
@@ -602,20 +615,6 @@ Public Class frmCheck
         Catch ex As Exception
 
         End Try
-
-        Dim strPass As String
-        Dim n As Integer = 1
-
-        Do Until n = 5 Or strPass = "00123"
-            strPass = InputBox("ادخل كلمة المرور ", "كلمة مرور مطلوبة")
-            n = n + 1
-        Loop
-
-        If n = 5 And strPass <> "00123" Then
-            MsgBox("كلمة المرور التي ادخلتها خاطئة... الرجاء حاول مرة أخرى", MsgBoxStyle.OkOnly, "خطأ في كلمة المرور")
-            End
-            Me.Show()
-        End If
 
     End Sub
 

@@ -44,12 +44,30 @@ Public Class ChequeTests
     End Sub
 
     <Fact>
-    Public Sub DeleteRemovesTheLoadedChequeThenAsksThePassword()
+    Public Sub DeleteAsksThePasswordThenRemovesOnlyTheLoadedCheque()
         Dim main As frmCheck = MainWindowTests.OpenMain("55", "سامي", "10")
         main.btnSave.PerformClick()
+        main.txtCustomerName.Text = "خالد"
+        main.txtChequeNo.Text = "55"
+        main.txtValue.Text = "20"
+        main.btnSave.PerformClick()
         Modals.Run(Sub() main.btnSearch.PerformClick(), Modals.Pick("55"))
-        Modals.Run(Sub() main.btnDelete.PerformClick(), Modals.Press(DialogResult.Yes), Modals.Type("00123"))
-        Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM Cheque"))
+        Dim atPrompt As Object = Nothing
+        Dim answer As Action(Of Form) = Sub(f)
+                                            If f.Controls.OfType(Of TextBox)().Any() Then
+                                                atPrompt = Scalar("SELECT COUNT(*) FROM Cheque")
+                                                Modals.Type("00123")(f)
+                                            Else
+                                                f.DialogResult = DialogResult.Yes
+                                            End If
+                                        End Sub
+        Dim m As New Modals(answer, answer, answer)
+        Using m
+            main.btnDelete.PerformClick()
+        End Using
+        Assert.Equal({"هل انت متاكد من الحذف"}, m.Messages.ToArray())
+        Assert.Equal(2L, atPrompt)
+        Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM Cheque"))
         Assert.Equal("", main.txtChequeNo.Text)
     End Sub
 
