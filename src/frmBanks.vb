@@ -27,7 +27,9 @@ Public Class frmBanks
         Try
             dt = GetDataFromTable("SELECT * FROM Banks WHERE ID = " & ID.ToString)
         Catch ex As Exception
-            ' If the lookup throws, the fields keep whatever they showed before.
+            ' If the lookup throws, no bank is loaded, so the fields that stay are not saved over it.
+            ID = 0
+            MessageBox.Show(ex.Message)
             Exit Sub
         End Try
 
@@ -133,7 +135,7 @@ Public Class frmBanks
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class

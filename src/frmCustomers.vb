@@ -20,9 +20,11 @@ Public Class frmCustomers
         '-------------------------[ Part 1 ]----------------------------
         Dim result As DataTable
         Try
-            ' If the query fails, the fields keep whatever they showed before.
+            ' If the query fails, no customer is loaded, so the fields that stay are not saved over it.
             result = GetDataFromTable("SELECT * FROM Customer WHERE CustId = " + ID.ToString)
         Catch ex As Exception
+            ID = 0
+            MessageBox.Show(ex.Message)
             Return
         End Try
         '-------------------------[ Part 2 ]----------------------------
@@ -135,7 +137,7 @@ Public Class frmCustomers
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 

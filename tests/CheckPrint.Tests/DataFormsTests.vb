@@ -33,6 +33,27 @@ Public Class DataFormsTests
     End Sub
 
     <Fact>
+    Public Sub ABankThatFailsToLoadIsNotSavedOver()
+        DoCommand("INSERT INTO Banks (BankName, AccountNo) VALUES ('بنك الاردن', '1'), ('البنك العربي', '2')", Nothing, False)
+        Dim main As frmCheck = MainWindowTests.OpenMain()
+        Modals.Run(Sub() main.btnBanks.PerformClick(),
+                   Sub(f)
+                       Dim banks As frmBanks = CType(f, frmBanks)
+                       banks.btnSearch.PerformClick()
+                       banks.btnSearch.PerformClick()
+                       DatabaseAway(False)
+                       banks.btnSave.PerformClick()
+                       banks.Close()
+                   End Sub, Modals.Pick("الاردن"),
+                   Sub(f)
+                       Modals.Pick("العربي")(f)
+                       DatabaseAway(True)
+                   End Sub,
+                   Modals.Press(DialogResult.OK))
+        Assert.Equal("2", Scalar("SELECT AccountNo FROM Banks WHERE BankName = 'البنك العربي'"))
+    End Sub
+
+    <Fact>
     Public Sub BankSearchFiltersByPartOfTheName()
         DoCommand("INSERT INTO Banks (BankName) VALUES ('بنك الاردن'), ('البنك العربي'), ('بنك الاسكان')", Nothing, False)
         Using search As New frmBankSearch
@@ -82,6 +103,27 @@ Public Class DataFormsTests
         Assert.Equal(2, System.Text.RegularExpressions.Regex.Matches(printed, "CustName1 \(200, 0\): سامي").Count)
         Assert.Equal(2L, Scalar("SELECT COUNT(*) FROM Customer"))
         Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM Customer WHERE CustName = 'سامي'"))
+    End Sub
+
+    <Fact>
+    Public Sub ACustomerThatFailsToLoadIsNotSavedOver()
+        DoCommand("INSERT INTO Customer (CustName, Phone) VALUES ('سامي', '1'), ('خالد', '2')", Nothing, False)
+        Dim main As frmCheck = MainWindowTests.OpenMain()
+        Modals.Run(Sub() main.btnCustomers.PerformClick(),
+                   Sub(f)
+                       Dim customers As frmCustomers = CType(f, frmCustomers)
+                       customers.btnSearch.PerformClick()
+                       customers.btnSearch.PerformClick()
+                       DatabaseAway(False)
+                       customers.btnSave.PerformClick()
+                       customers.Close()
+                   End Sub, Modals.Pick("سامي"),
+                   Sub(f)
+                       Modals.Pick("خالد")(f)
+                       DatabaseAway(True)
+                   End Sub,
+                   Modals.Press(DialogResult.OK), Modals.Press(DialogResult.No))
+        Assert.Equal("2", Scalar("SELECT Phone FROM Customer WHERE CustName = 'خالد'"))
     End Sub
 
     <Fact>

@@ -124,6 +124,7 @@ Public MustInherit Class FreshDatabase
     Protected Sub New()
         Dim file As String = Path.Combine(Application.StartupPath, "mdb.mdb")
         If IO.File.Exists(file) Then IO.File.Delete(file)
+        If IO.File.Exists(file & ".away") Then IO.File.Delete(file & ".away")
         Using connection As SqliteConnection = Jet.JetEngine.Open(file), command As New SqliteCommand(IO.File.ReadAllText(Path.Combine(Application.StartupPath, "mdb.sql")), connection)
             command.ExecuteNonQuery()
         End Using
@@ -134,6 +135,17 @@ Public MustInherit Class FreshDatabase
         For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
             f.Dispose()
         Next
+    End Sub
+
+    ''' <summary>Moves mdb.mdb aside, so that the program's next read fails as with a lost database, or puts it back.</summary>
+    Protected Shared Sub DatabaseAway(ByVal away As Boolean)
+        Dim file As String = Path.Combine(Application.StartupPath, "mdb.mdb")
+        If away Then
+            IO.File.Move(file, file & ".away")
+        Else
+            IO.File.Delete(file)
+            IO.File.Move(file & ".away", file)
+        End If
     End Sub
 
     Protected Shared Function Scalar(ByVal sql As String, ByVal ParamArray values() As Object) As Object
