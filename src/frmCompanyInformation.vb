@@ -16,7 +16,9 @@ Public Class frmCompanyInformation
         Try
             dt1 = GetDataFromTable("SELECT * FROM CompanyInfo WHERE ID = 1")
         Catch ex As Exception
-            ' If the read fails, the fields stay empty and no message is shown.
+            ' If the read fails, the fields stay empty and can't be saved over the stored profile.
+            MessageBox.Show(ex.Message)
+            btnSave.Enabled = False
             Exit Sub
         End Try
         If dt1.Rows.Count > 0 Then
@@ -44,7 +46,11 @@ Public Class frmCompanyInformation
         dlg.Filter = "Image Files (*.bmp, *.jpg, *.png,*.jpeg)|*.bmp;*.jpg;*.png;*.jpeg"
         dlg.Title = "Load Image"
         If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            pbLogo.BackgroundImage = Image.FromFile(dlg.FileName)
+            Using MyImage As Image = Image.FromFile(dlg.FileName)
+                Dim OldImage As Image = pbLogo.BackgroundImage
+                pbLogo.BackgroundImage = New Bitmap(MyImage)
+                If OldImage IsNot Nothing Then OldImage.Dispose()
+            End Using
         End If
     End Sub
 
@@ -58,13 +64,13 @@ Public Class frmCompanyInformation
     ''' </summary>
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Dim bytImage1() As Byte
-        If IsNothing(pbLogo.BackgroundImage) = False Then
-            bytImage1 = ImageToBytes(pbLogo.BackgroundImage)
-        Else
-            bytImage1 = Nothing
-        End If
         Dim result As Integer = 0
         Try
+            If IsNothing(pbLogo.BackgroundImage) = False Then
+                bytImage1 = ImageToBytes(pbLogo.BackgroundImage)
+            Else
+                bytImage1 = Nothing
+            End If
             ' Doubling single quotes keeps an apostrophe inside the SQL text literal, e.g. O'Neil
             ' becomes 'O''Neil'.
             result = DoCommand("UPDATE CompanyInfo SET ArCompanyName = '" + txtArName.Text.Replace("'", "''") + "', EnCompanyName ='" + txtEnName.Text().Replace("'", "''") + _
@@ -86,19 +92,18 @@ Public Class frmCompanyInformation
             If Not MyImage Is Nothing Then
                 ' Draws the image onto a new bitmap of the same size so it is always stored as
                 ' PNG, whatever the source format.
-                Dim MyBitMap As New Bitmap(MyImage, MyImage.Width, MyImage.Height)
-                Dim MyStream As New System.IO.MemoryStream
-                MyBitMap.Save(MyStream, System.Drawing.Imaging.ImageFormat.Png)
-                Dim bytA() As Byte
-                bytA = MyStream.GetBuffer
-                MyStream.Close()
-                Return bytA
+                Using MyBitMap As New Bitmap(MyImage, MyImage.Width, MyImage.Height), MyStream As New System.IO.MemoryStream
+                    MyBitMap.Save(MyStream, System.Drawing.Imaging.ImageFormat.Png)
+                    Dim bytA() As Byte
+                    bytA = MyStream.ToArray
+                    Return bytA
+                End Using
             Else
                 Return Nothing
             End If
         Catch ex As Exception
-            ' Any failure returns Nothing, the same as having no image.
-            Return Nothing
+            ' A failure is passed on, so that Save doesn't store it as no logo.
+            Throw
         End Try
     End Function
 
@@ -109,7 +114,10 @@ Public Class frmCompanyInformation
                 bytBLOBData = FldName
                 Dim MyStream As New System.IO.MemoryStream(bytBLOBData)
                 Dim MyImage As Image
-                MyImage = Image.FromStream(MyStream)
+                ' GDI+ needs the stream of an image read from it, so a copy is kept and the stream closed.
+                Using StreamImage As Image = Image.FromStream(MyStream)
+                    MyImage = New Bitmap(StreamImage)
+                End Using
                 MyStream.Close()
                 Return MyImage
             Else
@@ -131,6 +139,7 @@ Public Class frmCompanyInformation
             ' haven't been saved do not print.
             dtInfo = GetDataFromTable("SELECT * FROM CompanyInfo WHERE ID = 1")
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
             Exit Sub
         End Try
 

@@ -149,6 +149,20 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub CompanyInformationThatFailsToLoadIsNotSavedOver()
+        DoCommand("UPDATE CompanyInfo SET ArCompanyName = 'شركة الامل' WHERE ID = 1", Nothing, False)
+        DatabaseAway(True)
+        Dim company As New frmCompanyInformation
+        Modals.Run(Sub() company.Show(),
+                   Sub(f)
+                       DatabaseAway(False)
+                       f.DialogResult = DialogResult.OK
+                   End Sub)
+        company.btnSave.PerformClick()
+        Assert.Equal("شركة الامل", Scalar("SELECT ArCompanyName FROM CompanyInfo WHERE ID = 1"))
+    End Sub
+
+    <Fact>
     Public Sub VoucherFromAChequeIsNumberedAndPreviewed()
         DoCommand("UPDATE Settings SET PayedNoStart = 7 WHERE ID = 1", Nothing, False)
         DoCommand("INSERT INTO PaymentVoucher (PayedNo) VALUES (9)", Nothing, False)
