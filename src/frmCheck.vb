@@ -683,7 +683,7 @@ Public Class frmCheck
             If saveFile.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
                 _now = Date.Now.Day & "-" & Date.Now.Month & "-" & Date.Now.Year
-                System.IO.File.Copy(Application.StartupPath + "\mdb.mdb", saveFile.FileName)
+                System.IO.File.Copy(Application.StartupPath + "\mdb.mdb", saveFile.FileName, True)
             End If
         Catch ioExp As IOException
 
