@@ -245,9 +245,9 @@ Public Class ReportViewForm
                 Result = DoCommand("UPDATE DefualtReportOption INNER JOIN ReportOption ON DefualtReportOption.ID = ReportOption.ID SET ReportOption.EnfldLeft = [DefualtReportOption].[EnfldLeft], ReportOption.EnfldTop = [DefualtReportOption].[EnfldTop];", Nothing, False)
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
-        ' The preview is rebuilt even if the copy failed.
         Me.PrintPreview(ReportName, NumbertText) = value
         cmdFeildText.SelectedIndex = -1
         ' Set after clearing the selection, so the boxes read 0 whatever the selection handler

@@ -14,7 +14,7 @@ Public Class frmChecksReport
             cmbBanks.DisplayMember = "BankName"
             cmbBanks.ValueMember = "ID"
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 

@@ -12,7 +12,9 @@ Public Class frmSettings
         Try
             dt = GetDataFromTable("SELECT * FROM Settings WHERE ID = 1")
         Catch ex As Exception
-            ' If the read fails, the form keeps its default values.
+            ' If the read fails, the form keeps its default values and can't save them over the stored ones.
+            MessageBox.Show(ex.Message)
+            btnSave.Enabled = False
             Exit Sub
         End Try
 
