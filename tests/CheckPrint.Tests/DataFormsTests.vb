@@ -32,24 +32,30 @@ Public Class DataFormsTests
         Assert.Equal({"بنك الاردن", "123", "عمان"}, rows.Rows(0).ItemArray.Select(Function(x) x.ToString()).ToArray())
     End Sub
 
+    ''' <summary>
+    ''' Opens a data form, loads the record found by first, picks the one found by second while the
+    ''' database is away (its error answered OK), then saves with the database back.
+    ''' </summary>
+    Private Shared Sub SaveAfterAFailedLoad(ByVal open As Button, ByVal first As String, ByVal second As String, ByVal ParamArray afterwards() As Action(Of Form))
+        Dim press As Action(Of Form, String) = Sub(f, name) CType(f.Controls.Find(name, True)(0), Button).PerformClick()
+        Dim answers() As Action(Of Form) = {Sub(f)
+                                                press(f, "btnSearch")
+                                                press(f, "btnSearch")
+                                                DatabaseAway(False)
+                                                press(f, "btnSave")
+                                                f.Close()
+                                            End Sub, Modals.Pick(first),
+                                            Sub(f)
+                                                Modals.Pick(second)(f)
+                                                DatabaseAway(True)
+                                            End Sub, Modals.Press(DialogResult.OK)}
+        Modals.Run(Sub() open.PerformClick(), answers.Concat(afterwards).ToArray())
+    End Sub
+
     <Fact>
     Public Sub ABankThatFailsToLoadIsNotSavedOver()
         DoCommand("INSERT INTO Banks (BankName, AccountNo) VALUES ('بنك الاردن', '1'), ('البنك العربي', '2')", Nothing, False)
-        Dim main As frmCheck = MainWindowTests.OpenMain()
-        Modals.Run(Sub() main.btnBanks.PerformClick(),
-                   Sub(f)
-                       Dim banks As frmBanks = CType(f, frmBanks)
-                       banks.btnSearch.PerformClick()
-                       banks.btnSearch.PerformClick()
-                       DatabaseAway(False)
-                       banks.btnSave.PerformClick()
-                       banks.Close()
-                   End Sub, Modals.Pick("الاردن"),
-                   Sub(f)
-                       Modals.Pick("العربي")(f)
-                       DatabaseAway(True)
-                   End Sub,
-                   Modals.Press(DialogResult.OK))
+        SaveAfterAFailedLoad(MainWindowTests.OpenMain().btnBanks, "الاردن", "العربي")
         Assert.Equal("2", Scalar("SELECT AccountNo FROM Banks WHERE BankName = 'البنك العربي'"))
     End Sub
 
@@ -108,21 +114,7 @@ Public Class DataFormsTests
     <Fact>
     Public Sub ACustomerThatFailsToLoadIsNotSavedOver()
         DoCommand("INSERT INTO Customer (CustName, Phone) VALUES ('سامي', '1'), ('خالد', '2')", Nothing, False)
-        Dim main As frmCheck = MainWindowTests.OpenMain()
-        Modals.Run(Sub() main.btnCustomers.PerformClick(),
-                   Sub(f)
-                       Dim customers As frmCustomers = CType(f, frmCustomers)
-                       customers.btnSearch.PerformClick()
-                       customers.btnSearch.PerformClick()
-                       DatabaseAway(False)
-                       customers.btnSave.PerformClick()
-                       customers.Close()
-                   End Sub, Modals.Pick("سامي"),
-                   Sub(f)
-                       Modals.Pick("خالد")(f)
-                       DatabaseAway(True)
-                   End Sub,
-                   Modals.Press(DialogResult.OK), Modals.Press(DialogResult.No))
+        SaveAfterAFailedLoad(MainWindowTests.OpenMain().btnCustomers, "سامي", "خالد", Modals.Press(DialogResult.No))
         Assert.Equal("2", Scalar("SELECT Phone FROM Customer WHERE CustName = 'خالد'"))
     End Sub
 
