@@ -12,10 +12,6 @@ Public Class frmCustomerSearch
         Try
             ' An empty box matches every customer.
             dt = GetDataFromTable("SELECT CustId,CustName,Phone FROM Customer WHERE CustName LIKE ? ORDER BY CustName", "%" & txtCustName.Text.Trim & "%")
-
-            If dt Is Nothing Then
-                Throw New Exception("")
-            End If
         Catch ex As Exception
             Exit Sub
         End Try

@@ -124,9 +124,6 @@ Public Class frmPaymentVoucher
             Dim DT As DataTable
             Try
                 DT = GetDataFromTable("SELECT * FROM Customer WHERE CustId = ?", DlgSearch.ID)
-                If DT Is Nothing Then
-                    Throw New Exception("")
-                End If
             Catch ex As Exception
                 Exit Sub
             End Try
@@ -178,9 +175,6 @@ Public Class frmPaymentVoucher
         Dim DT As DataTable
         Try
             DT = GetDataFromTable("SELECT * FROM PaymentVoucher WHERE ID = (SELECT Max(ID) FROM PaymentVoucher)")
-            If DT Is Nothing Then
-                Throw New Exception("")
-            End If
         Catch ex As Exception
             Exit Sub
         End Try

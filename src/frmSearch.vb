@@ -12,10 +12,6 @@ Public Class frmSearch
         Try
             ' An empty box matches every cheque.
             dt = GetDataFromTable("SELECT ID,CheckNo,CheckDate,Customer,CheckAmmount FROM Cheque WHERE CheckNo LIKE ? ORDER BY ID", "%" & txtCheckNo.Text.Trim & "%")
-
-            If dt Is Nothing Then
-                Throw New Exception("")
-            End If
         Catch ex As Exception
             Exit Sub
         End Try

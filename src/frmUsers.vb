@@ -19,9 +19,6 @@ Public Class frmUsers
 
         Try
             dt = GetDataFromTable("SELECT ID,UserName,Password FROM Users ORDER BY UserName")
-            If dt Is Nothing Then
-                Throw New Exception("")
-            End If
         Catch ex As Exception
             Exit Sub
         End Try
