@@ -16,9 +16,9 @@ Public Class frmCheck
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
        
-        Dim listrela As New frmA
+        Dim Frm As New frmA
 
-        listrela.ShowDialog()
+        Frm.ShowDialog()
     End Sub
 
     Private Sub frmCheck_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
@@ -69,9 +69,9 @@ Public Class frmCheck
     End Sub
 
     Private Sub btnActivation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnActivation.Click
-        Dim listrela As New frmActivation
+        Dim Frm As New frmActivation
 
-        listrela.ShowDialog()
+        Frm.ShowDialog()
     End Sub
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
@@ -164,8 +164,7 @@ Public Class frmCheck
     End Sub
 
     Private Sub txtValue_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtValue.Leave
-        Dim DblValue As String = txtValue.Text
-        If Decimal.TryParse(DblValue, Nothing) Then
+        If Decimal.TryParse(txtValue.Text, Nothing) Then
             txtValue.Text = Convert.ToDouble(txtValue.Text).ToString("0.000")
         Else
             txtValue.Text = "0.000"
@@ -193,15 +192,15 @@ Public Class frmCheck
             chkIsDate.Checked = False
             chkIsFirst.Checked = False
             dtpCheckDate.Value = Now.Date
-            cmbCustDetails.SelectedIndex = CInt(0)
+            cmbCustDetails.SelectedIndex = 0
             txtCustomerName.Text = ""
-            cmbCustTital.SelectedIndex = CInt(0)
+            cmbCustTital.SelectedIndex = 0
             txtChequeNo.Text = ""
             txtDescription.Text = ""
             txtValue.Text = ""
             cmbCustDetails.Visible = True
             cmbCustTital.Visible = True
-            cmbBanks.SelectedIndex = CInt(0)
+            cmbBanks.SelectedIndex = 0
         End If
     End Sub
     Private Sub FillCombo()
@@ -215,8 +214,8 @@ Public Class frmCheck
             cmbCustDetails.DisplayMember = "Details"
             cmbCustDetails.ValueMember = "Details"
 
-            cmbCustTital.SelectedIndex = CInt(0)
-            cmbCustDetails.SelectedIndex = CInt(0)
+            cmbCustTital.SelectedIndex = 0
+            cmbCustDetails.SelectedIndex = 0
         Catch ex As Exception
 
         End Try
@@ -254,9 +253,9 @@ Public Class frmCheck
     End Sub
 
     Private Sub btnReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReport.Click
-        Dim listrela As New frmChecksReport
+        Dim Frm As New frmChecksReport
 
-        listrela.ShowDialog()
+        Frm.ShowDialog()
     End Sub
 
 
@@ -595,10 +594,10 @@ Public Class frmCheck
                 chkIsDate.Checked = False
                 chkIsFirst.Checked = False
                 dtpCheckDate.Value = Now.Date
-                cmbCustDetails.SelectedIndex = CInt(0)
+                cmbCustDetails.SelectedIndex = 0
                 txtCustomerName.Text = ""
-                cmbCustTital.SelectedIndex = CInt(0)
-                cmbBanks.SelectedIndex = CInt(0)
+                cmbCustTital.SelectedIndex = 0
+                cmbBanks.SelectedIndex = 0
                 txtChequeNo.Text = ""
                 txtDescription.Text = ""
                 txtValue.Text = ""
@@ -676,13 +675,11 @@ Public Class frmCheck
         Try
 
             Dim saveFile As New SaveFileDialog
-            Dim _now As String
             saveFile.Filter = "Back Up Databas |*.melletix"
 
 
             If saveFile.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
-                _now = Date.Now.Day & "-" & Date.Now.Month & "-" & Date.Now.Year
                 System.IO.File.Copy(Application.StartupPath + "\mdb.mdb", saveFile.FileName, True)
             End If
         Catch ioExp As IOException
@@ -709,7 +706,7 @@ Public Class frmCheck
         txtValue.Text = ""
         cmbCustDetails.Visible = True
         cmbCustTital.Visible = True
-        cmbBanks.SelectedIndex = CInt(0)
+        cmbBanks.SelectedIndex = 0
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -33,7 +33,7 @@ Public Class frmSettings
         Try
             ' Long.Parse throws on empty or non-numeric text, so nothing is saved and 0 is
             ' reported. Checkbox values enter the SQL as True or False text.
-            rslt = DoCommand("UPDATE Settings SET PayedNoStart = " & CStr(Long.Parse(txtPaymentNo.Text)) & ", IsAutoPayedNo =" & CStr(chkIsAutoPayedNo.Checked) & ", PrintFromCheck =" & CStr(chkPrintFromCheck.Checked) & ", ShowConfirmationMsg= " & chkShowConfirmationMsg.Checked & ",DirectPrint = " & chkDirectPrint.Checked & " WHERE ID = 1", Nothing, False)
+            rslt = DoCommand("UPDATE Settings SET PayedNoStart = " & Long.Parse(txtPaymentNo.Text) & ", IsAutoPayedNo =" & chkIsAutoPayedNo.Checked & ", PrintFromCheck =" & chkPrintFromCheck.Checked & ", ShowConfirmationMsg= " & chkShowConfirmationMsg.Checked & ",DirectPrint = " & chkDirectPrint.Checked & " WHERE ID = 1", Nothing, False)
         Catch ex As Exception
             rslt = 0
         End Try
