@@ -4,9 +4,9 @@ Imports System.Data.OleDb
 ''' </summary>
 Public Class frmCompanyInformation
     Private Sub frmCompanyInformation_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        ' Enter (key code 13) moves focus to the next control. KeyPreview lets the form see keys
-        ' before the text boxes do.
-        If e.KeyCode = 13 Then
+        ' Enter moves focus to the next control. KeyPreview lets the form see keys before the text
+        ' boxes do.
+        If e.KeyCode = Keys.Enter Then
             SendKeys.Send("{TAB}")
         End If
     End Sub
@@ -94,9 +94,7 @@ Public Class frmCompanyInformation
                 ' PNG, whatever the source format.
                 Using MyBitMap As New Bitmap(MyImage, MyImage.Width, MyImage.Height), MyStream As New System.IO.MemoryStream
                     MyBitMap.Save(MyStream, System.Drawing.Imaging.ImageFormat.Png)
-                    Dim bytA() As Byte
-                    bytA = MyStream.ToArray
-                    Return bytA
+                    Return MyStream.ToArray
                 End Using
             Else
                 Return Nothing
@@ -107,12 +105,10 @@ Public Class frmCompanyInformation
         End Try
     End Function
 
-    Public Function BytesToImage(ByVal FldName As Byte()) As Image
+    Public Function BytesToImage(ByVal ImageBytes As Byte()) As Image
         Try
-            If FldName IsNot DBNull.Value Then
-                Dim bytBLOBData() As Byte
-                bytBLOBData = FldName
-                Dim MyStream As New System.IO.MemoryStream(bytBLOBData)
+            If ImageBytes IsNot DBNull.Value Then
+                Dim MyStream As New System.IO.MemoryStream(ImageBytes)
                 Dim MyImage As Image
                 ' GDI+ needs the stream of an image read from it, so a copy is kept and the stream closed.
                 Using StreamImage As Image = Image.FromStream(MyStream)
