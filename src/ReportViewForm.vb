@@ -160,38 +160,38 @@ Public Class ReportViewForm
     ''' </summary>
     Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
         Try
-            Dim objAs As Object
+            Dim report As Object
             If My.Settings.SysLang = "Ar" Then
-                objAs = New CheckReport
+                report = New CheckReport
             Else
-                objAs = New EnCheckReport
+                report = New EnCheckReport
             End If
-            Dim ob As FieldObject
-            Dim ob2 As TextObject
+            Dim fieldObject As FieldObject
+            Dim textObject As TextObject
             ' Field IDs 1–7 follow the same order as the rows in PrintPreview. ID 5 (IntText1) is
             ' a TextObject and the rest are FieldObjects, which is why there are two variables.
             Select Case cmdFeildText.SelectedValue
                 Case 1
-                    ob = objAs.ReportDefinition.Sections(2).ReportObjects("CheckDate2")
+                    fieldObject = report.ReportDefinition.Sections(2).ReportObjects("CheckDate2")
                 Case 2
-                    ob = objAs.ReportDefinition.Sections(2).ReportObjects("UnderLine2")
+                    fieldObject = report.ReportDefinition.Sections(2).ReportObjects("UnderLine2")
                 Case 3
-                    ob = objAs.ReportDefinition.Sections(2).ReportObjects("CustName1")
+                    fieldObject = report.ReportDefinition.Sections(2).ReportObjects("CustName1")
                 Case 4
-                    ob = objAs.ReportDefinition.Sections(2).ReportObjects("DecimalAmmount1")
+                    fieldObject = report.ReportDefinition.Sections(2).ReportObjects("DecimalAmmount1")
                 Case 5
-                    ob2 = objAs.ReportDefinition.Sections(2).ReportObjects("IntText1")
+                    textObject = report.ReportDefinition.Sections(2).ReportObjects("IntText1")
                 Case 6
-                    ob = objAs.ReportDefinition.Sections(2).ReportObjects("NumbertText1")
+                    fieldObject = report.ReportDefinition.Sections(2).ReportObjects("NumbertText1")
                 Case 7
-                    ob = objAs.ReportDefinition.Sections(2).ReportObjects("Descr1")
+                    fieldObject = report.ReportDefinition.Sections(2).ReportObjects("Descr1")
             End Select
             If cmdFeildText.SelectedValue = 5 Then
-                ob2.Left = Convert.ToInt32(nudLeft.Value)
-                ob2.Top = Convert.ToInt32(nudTop.Value)
+                textObject.Left = Convert.ToInt32(nudLeft.Value)
+                textObject.Top = Convert.ToInt32(nudTop.Value)
             Else
-                ob.Left = Convert.ToInt32(nudLeft.Value)
-                ob.Top = Convert.ToInt32(nudTop.Value)
+                fieldObject.Left = Convert.ToInt32(nudLeft.Value)
+                fieldObject.Top = Convert.ToInt32(nudTop.Value)
             End If
 
             Dim DT As New DataTable
@@ -203,18 +203,18 @@ Public Class ReportViewForm
             Catch ex As Exception
                 Exit Sub
             End Try
-            Dim EnumberText As String = ""
+            Dim AmountText As String = ""
             ' If no cheque row exists, the amount-in-words formula is set to an empty string.
             If DT.Rows.Count > 0 Then
                 If My.Settings.SysLang = "Ar" Then
-                    EnumberText = New clsConversion().Horof(DT.Rows(0).Item("CheckAmmount").ToString())
+                    AmountText = New clsConversion().Horof(DT.Rows(0).Item("CheckAmmount").ToString())
                 Else
-                    EnumberText = New clsConversion().ConvertNumberToENG(DT.Rows(0).Item("CheckAmmount").ToString())
+                    AmountText = New clsConversion().ConvertNumberToENG(DT.Rows(0).Item("CheckAmmount").ToString())
                 End If
             End If
-            objAs.DataDefinition.FormulaFields.Item("NumbertText").Text = "'" & EnumberText & "'"
-            objAs.SetDataSource(DT)
-            CrystalReportViewer.ReportSource = objAs
+            report.DataDefinition.FormulaFields.Item("NumbertText").Text = "'" & AmountText & "'"
+            report.SetDataSource(DT)
+            CrystalReportViewer.ReportSource = report
             CrystalReportViewer.Refresh()
 
         Catch ex As Exception
