@@ -34,7 +34,7 @@ Public Class frmBankSearch
 
     End Sub
 
-    Private Sub txtCheckNo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtBankName.KeyDown
+    Private Sub txtBankName_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtBankName.KeyDown
 
         If e.KeyCode = Keys.Enter Then
             FillGrid()
