@@ -19,7 +19,7 @@ Public Class frmChecksReport
     End Sub
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
-        Dim SqlCc As DataTable
+        Dim dtCheques As DataTable
         Dim wh As String = ""
         If dtpFromDate.Checked Then
             ' DATEVALUE drops the time part, so both end dates count as whole days.
@@ -50,12 +50,11 @@ Public Class frmChecksReport
             wh &= " AND Bank = '" & cmbBanks.Text.Replace("'", "''") & "'"
         End If
 
-        SqlCc = New DataTable
         Try
             ' The CheckNo condition lets every filter above start with " AND", and leaves out rows
             ' with an empty cheque number.
-            SqlCc = GetDataFromTable("SELECT * FROM Cheque WHERE CheckNo <>''" & wh)
-            If SqlCc Is Nothing Then
+            dtCheques = GetDataFromTable("SELECT * FROM Cheque WHERE CheckNo <>''" & wh)
+            If dtCheques Is Nothing Then
                 Throw New Exception("")
             End If
         Catch ex As Exception
@@ -63,7 +62,7 @@ Public Class frmChecksReport
         End Try
 
         Dim PrintReportForm As New ReportViewForm
-        PrintReportForm.PrintPreview("AllCheckReport", "", "") = SqlCc
+        PrintReportForm.PrintPreview("AllCheckReport", "", "") = dtCheques
         PrintReportForm.ShowDialog()
 
     End Sub
