@@ -17,7 +17,6 @@ Public Class frmCustomers
 
     End Sub
     Private Sub FillText()
-        '-------------------------[ Part 1 ]----------------------------
         Dim result As DataTable
         Try
             ' If the query fails, no customer is loaded, so the fields that stay are not saved over it.
@@ -27,7 +26,6 @@ Public Class frmCustomers
             MessageBox.Show(ex.Message)
             Return
         End Try
-        '-------------------------[ Part 2 ]----------------------------
         If (result.Rows.Count > 0) Then
             ' Only the first matching row is shown.
             txtCustName.Text = result.Rows(0).Item("CustName").ToString()
@@ -38,12 +36,10 @@ Public Class frmCustomers
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        '-------------------------[ Part 1 ]----------------------------
         If (txtCustName.Text.Trim() = "") Then
             MessageBox.Show("الرجاء ادخال اسم العميل")
             Return
         End If
-        '-------------------------[ Part 2 ]----------------------------
 
         Dim result As Integer = 0
         If (ID > 0) Then
@@ -67,16 +63,15 @@ Public Class frmCustomers
                 MessageBox.Show("لم يتم حفظ العميل   ,  " + CStr(result))
             End If
         Else
-            '-------------------------[ Part 1 ]----------------------------
 
-            Dim result2 As DataTable
+            Dim duplicates As DataTable
 
             Try
 
                 ' Answering No cancels before anything is written; Yes inserts the duplicate name
                 ' anyway.
-                result2 = GetDataFromTable("SELECT * FROM Customer WHERE CustName = '" + txtCustName.Text.Trim.Replace("'", "''") + "'")
-                If (result2.Rows.Count > 0) Then
+                duplicates = GetDataFromTable("SELECT * FROM Customer WHERE CustName = '" + txtCustName.Text.Trim.Replace("'", "''") + "'")
+                If (duplicates.Rows.Count > 0) Then
                     If (MessageBox.Show("اسم العميل مكرر هل تريد الاستمرار بالحفظ", "", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.No) Then
                         Return
                     End If
@@ -101,7 +96,6 @@ Public Class frmCustomers
             Else
                 MessageBox.Show("لم يتم حفظ العميل   ,  " + CStr(result))
             End If
-            '-------------------------[ Part 2 ]----------------------------
 
         End If
     End Sub
