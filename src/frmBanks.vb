@@ -51,23 +51,23 @@ Public Class frmBanks
             Exit Sub
         End If
 
-        Dim IValToInsert As Integer = 0
+        Dim result As Integer = 0
 
         If ID > 0 Then
             Try
                 ' Single quotes are doubled so that text containing an apostrophe stays inside its
                 ' SQL string literal.
-                IValToInsert = DoCommand("UPDATE Banks SET BankName = '" & txtBankName.Text.Replace("'", "''") & _
+                result = DoCommand("UPDATE Banks SET BankName = '" & txtBankName.Text.Replace("'", "''") & _
                                          "', AccountNo ='" & txtAccountNo.Text.Replace("'", "''") & _
                                          "', Branch ='" & txtBranch.Text.Replace("'", "''") & _
                                          "' WHERE ID = " & ID.ToString, Nothing, False)
             Catch ex As Exception
-                IValToInsert = 0
+                result = 0
             End Try
 
             ' Success means exactly one row was affected. Any other count, or an exception (mapped
             ' to 0), shows that count in the message.
-            If IValToInsert = 1 Then 'succeed to Update 
+            If result = 1 Then 'succeed to Update 
                 ' Resetting to zero makes the next Save insert a new row instead of overwriting
                 ' this one.
                 ID = 0
@@ -76,26 +76,26 @@ Public Class frmBanks
                 txtBranch.Text = ""
                 txtBankName.Focus()
             Else 'Failed
-                MessageBox.Show("لم يتم حفظ البنك   ,  " & IValToInsert)
+                MessageBox.Show("لم يتم حفظ البنك   ,  " & result)
             End If
         Else
             Try
-                IValToInsert = DoCommand("INSERT INTO Banks (BankName,AccountNo,Branch) VALUES ('" & _
+                result = DoCommand("INSERT INTO Banks (BankName,AccountNo,Branch) VALUES ('" & _
                                           txtBankName.Text.Replace("'", "''") & "','" & _
                                           txtAccountNo.Text.Replace("'", "''") & "', '" & _
                                           txtBranch.Text.Replace("'", "''") & "')", Nothing, False)
             Catch ex As Exception
-                IValToInsert = 0
+                result = 0
             End Try
 
-            If IValToInsert = 1 Then 'succeed to Insert 
+            If result = 1 Then 'succeed to Insert 
                 ID = 0
                 txtAccountNo.Text = ""
                 txtBankName.Text = ""
                 txtBranch.Text = ""
                 txtBankName.Focus()
             Else 'Failed
-                MessageBox.Show("لم يتم حفظ البنك   ,  " & IValToInsert)
+                MessageBox.Show("لم يتم حفظ البنك   ,  " & result)
             End If
         End If
 
@@ -119,18 +119,18 @@ Public Class frmBanks
                 Exit Sub
             End If
 
-            Dim IValToInsert As Integer = 0
+            Dim result As Integer = 0
 
-            IValToInsert = DoCommand("DELETE FROM Banks WHERE ID =" & ID.ToString, Nothing, False)
+            result = DoCommand("DELETE FROM Banks WHERE ID =" & ID.ToString, Nothing, False)
 
-            If IValToInsert = 1 Then 'succeed to Delete 
+            If result = 1 Then 'succeed to Delete 
                 ID = 0
                 txtAccountNo.Text = ""
                 txtBankName.Text = ""
                 txtBranch.Text = ""
                 txtBankName.Focus()
             Else 'Failed
-                MessageBox.Show("لم يتم الحذف   ,  " & IValToInsert)
+                MessageBox.Show("لم يتم الحذف   ,  " & result)
             End If
 
 

@@ -55,23 +55,23 @@ Public Class frmUsers
             Exit Sub
         End If
 
-        Dim IValToInsert As Integer = 0
+        Dim result As Integer = 0
 
         Try
             If ID > 0 Then
-                IValToInsert = DoCommand("UPDATE Users SET UserName = ?, Password = ? WHERE ID = ?", Nothing, False, txtUserName.Text.Trim, txtPassword.Text, ID)
+                result = DoCommand("UPDATE Users SET UserName = ?, Password = ? WHERE ID = ?", Nothing, False, txtUserName.Text.Trim, txtPassword.Text, ID)
             Else
-                IValToInsert = DoCommand("INSERT INTO Users (UserName, Password) VALUES (?, ?)", Nothing, False, txtUserName.Text.Trim, txtPassword.Text)
+                result = DoCommand("INSERT INTO Users (UserName, Password) VALUES (?, ?)", Nothing, False, txtUserName.Text.Trim, txtPassword.Text)
             End If
         Catch ex As Exception
-            IValToInsert = 0
+            result = 0
         End Try
 
-        If IValToInsert = 1 Then
+        If result = 1 Then
             FillGrid()
             ClearText()
         Else
-            MessageBox.Show("لم يتم حفظ المستخدم   ,  " & IValToInsert)
+            MessageBox.Show("لم يتم حفظ المستخدم   ,  " & result)
         End If
 
     End Sub
@@ -87,15 +87,15 @@ Public Class frmUsers
                 Exit Sub
             End If
 
-            Dim IValToInsert As Integer = 0
+            Dim result As Integer = 0
 
-            IValToInsert = DoCommand("DELETE FROM Users WHERE ID = ?", Nothing, False, ID)
+            result = DoCommand("DELETE FROM Users WHERE ID = ?", Nothing, False, ID)
 
-            If IValToInsert = 1 Then
+            If result = 1 Then
                 FillGrid()
                 ClearText()
             Else
-                MessageBox.Show("لم يتم الحذف   ,  " & IValToInsert)
+                MessageBox.Show("لم يتم الحذف   ,  " & result)
             End If
 
         Catch ex As Exception
