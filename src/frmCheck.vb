@@ -16,7 +16,7 @@ Public Class frmCheck
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
        
-        Dim Frm As New frmA
+        Dim Frm As New frmAbout
 
         Frm.ShowDialog()
     End Sub

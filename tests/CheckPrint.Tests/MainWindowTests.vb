@@ -35,7 +35,7 @@ Public Class MainWindowTests
         Dim shown As New List(Of String)
         Modals.Run(Sub() main.Button6.PerformClick(),
                    Modals.Look(Sub(f)
-                                   Dim about As frmA = CType(f, frmA)
+                                   Dim about As frmAbout = CType(f, frmAbout)
                                    shown.AddRange({about.Text, about.LabelProductName.Text, about.LabelVersion.Text, about.LabelCompanyName.Text, about.LabelCopyright.Text, about.TextBoxDescription.Text})
                                End Sub))
         Assert.Equal("About CheckPrint", shown(0))

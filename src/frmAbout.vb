@@ -1,6 +1,6 @@
-Public NotInheritable Class frmA
+Public NotInheritable Class frmAbout
 
-    Private Sub frmA_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Set the title of the form.
         Dim applicationTitle As String
         If My.Application.Info.Title <> "" Then
