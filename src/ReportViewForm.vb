@@ -4,7 +4,7 @@ Public Class ReportViewForm
     Dim ID As Integer
     Dim ReportName As String
     Dim NumbertText As String
-    Dim value As DataTable
+    Dim ReportData As DataTable
     ''' <summary>
     ''' The report name, amount text and data are kept so btnDefualt and Button1 can rebuild this
     ''' preview later. IsDemo is not kept, so those rebuilds pass none.
@@ -13,7 +13,7 @@ Public Class ReportViewForm
         Set(ByVal value As DataTable)
             Me.ReportName = ReportName
             Me.NumbertText = NumbertText
-            Me.value = value
+            Me.ReportData = value
             Dim rpt As New CrystalDecisions.CrystalReports.Engine.ReportDocument
             ' The report file is looked up beside the executable, and ReportName is given without
             ' the ".rpt" extension.
@@ -229,7 +229,7 @@ Public Class ReportViewForm
 
     Private Sub btnDefualt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDefualt.Click
         ' Reloads the saved positions, discarding any unsaved Refresh changes.
-        Me.PrintPreview(ReportName, NumbertText) = value
+        Me.PrintPreview(ReportName, NumbertText) = ReportData
     End Sub
 
     ''' <summary>
@@ -248,7 +248,7 @@ Public Class ReportViewForm
             MessageBox.Show(ex.Message)
             Exit Sub
         End Try
-        Me.PrintPreview(ReportName, NumbertText) = value
+        Me.PrintPreview(ReportName, NumbertText) = ReportData
         cmdFeildText.SelectedIndex = -1
         ' Set after clearing the selection, so the boxes read 0 whatever the selection handler
         ' did.
