@@ -21,6 +21,8 @@ Public Class frmCompanyInformation
             btnSave.Enabled = False
             Exit Sub
         End Try
+        ' The same form is shown again, so a read that works turns Save back on.
+        btnSave.Enabled = True
         If dt1.Rows.Count > 0 Then
             txtArName.Text = dt1.Rows(0)("ArCompanyName").ToString
             txtEnName.Text = dt1.Rows(0)("EnCompanyName").ToString

@@ -17,6 +17,8 @@ Public Class frmSettings
             btnSave.Enabled = False
             Exit Sub
         End Try
+        ' The same form is shown again, so a read that works turns Save back on.
+        btnSave.Enabled = True
 
         If dt.Rows.Count > 0 Then
             txtPaymentNo.Text = dt.Rows(0).Item("PayedNoStart").ToString
