@@ -143,6 +143,33 @@ Public Class DataFormsTests
         Assert.Equal({"70", "False", "True"}, {row("PayedNoStart").ToString(), row("IsAutoPayedNo").ToString(), row("DirectPrint").ToString()})
     End Sub
 
+    ''' <summary>
+    ''' Opens a form from the main window while the database is away (the form closed, its error
+    ''' answered OK), then opens the same form again with the database back, sets a box and saves.
+    ''' </summary>
+    Private Shared Sub SaveAgainAfterAFailedRead(ByVal open As Button, ByVal box As String, ByVal text As String)
+        DatabaseAway(True)
+        Modals.Run(Sub() open.PerformClick(), Modals.Press(DialogResult.Cancel), Modals.Press(DialogResult.OK))
+        DatabaseAway(False)
+        Modals.Run(Sub() open.PerformClick(),
+                   Sub(f)
+                       f.Controls.Find(box, True)(0).Text = text
+                       CType(f.Controls.Find("btnSave", True)(0), Button).PerformClick()
+                       f.Close()
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SettingsAndCompanyInformationSaveAgainAfterAFailedRead()
+        DoCommand("UPDATE Settings SET PayedNoStart = 27 WHERE ID = 1", Nothing, False)
+        DoCommand("UPDATE CompanyInfo SET Phone = '065' WHERE ID = 1", Nothing, False)
+        Dim main As frmCheck = MainWindowTests.OpenMain()
+        SaveAgainAfterAFailedRead(main.Button4, "txtPaymentNo", "28")
+        SaveAgainAfterAFailedRead(main.Button3, "txtPhone", "066")
+        Assert.Equal("28", Scalar("SELECT PayedNoStart FROM Settings WHERE ID = 1").ToString())
+        Assert.Equal("066", Scalar("SELECT Phone FROM CompanyInfo WHERE ID = 1"))
+    End Sub
+
     <Fact>
     Public Sub ActivationShowsTheDriveIdAndRefusesAWrongCode()
         Dim main As frmCheck = MainWindowTests.OpenMain()
